@@ -48,7 +48,7 @@ Public Class F1
         Me.KeyPreview = True
     End Sub
 
-    Private Sub Form1_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub Form1_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyUp
         On Error Resume Next
         If e.KeyCode = Keys.Enter Then
             Me.ProcessTabKey(Not e.Shift)
