@@ -8,12 +8,12 @@ Public Class Form3
     Dim ヤード1 = 0.9144
     Dim 尺1 = 0.303
     Dim マイル1 = 1609.3
-    Dim フィート1 = 0.304
-    Dim インチ1 = 0.025
+    Dim フィート1 = 0.3048
+    Dim インチ1 = 0.0254
     Dim 寸1 = 0.0303
     Dim 里1 = 3927.2
-    Dim マイクロcm1 = 1 / (10 ^ 6)
-    Dim ナノcm1 = 1 / (10 ^ 9)
+    Dim マイクロcm1 = 1 / (10 ^ 8)
+    Dim ナノcm1 = 1 / (10 ^ 11)
     Dim cm1 = 0.01
     Dim mm1 = 0.001
     Dim km1 = 1000
@@ -74,7 +74,7 @@ Public Class Form3
         to2 = L2.Text
 
 
-        ' Text typed into the box that matches no case leaves k unchanged from the previous click.
+        ' Text typed into the box that matches no case leaves T2 as it was, as a non-numeric T1 does.
         Select Case from1
             Case "メートル"
                 k = 長く1
@@ -102,6 +102,8 @@ Public Class Form3
                 k = mm1
             Case "km"
                 k = km1
+            Case Else
+                Exit Sub
         End Select
 
         Select Case to2
@@ -131,9 +133,11 @@ Public Class Form3
                 j = mm1
             Case "km"
                 j = km1
+            Case Else
+                Exit Sub
         End Select
 
-        ' Computes the target factor times the input divided by the source factor, in Single
+        ' T1 is given in L2's unit (j) and shown in L1's (k): j times the input divided by k, in Single
         ' precision. If T1 is not numeric, the conversion error is skipped and T2 keeps its old
         ' text.
         T2.Text = j * T1.Text / k

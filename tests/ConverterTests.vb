@@ -19,6 +19,7 @@ Public Class ConverterTests
     <InlineData("1", "km", "メートル", 1000)>
     <InlineData("2", "ヤード", "メートル", 1.8288)>
     <InlineData("3", "cm", "mm", 30)>
+    <InlineData("1", "フィート", "インチ", 12)>
     Sub StartConvertsTheInputIntoTheResultUnit(ByVal input As String, ByVal given As String, ByVal wanted As String, ByVal result As Double)
         Using c = Shown(New Form3)
             c.T1.Text = input
