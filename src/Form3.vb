@@ -4,7 +4,7 @@ Public Class Form3
     ''' <summary>
     ''' Each factor is metres per one unit, with メートル as 1. Both lists must use these exact strings.
     ''' </summary>
-    Dim 長く1 = 1
+    Dim メートル1 = 1
     Dim ヤード1 = 0.9144
     Dim 尺1 = 0.303
     Dim マイル1 = 1609.3
@@ -77,7 +77,7 @@ Public Class Form3
         ' Text typed into the box that matches no case leaves T2 as it was, as a non-numeric T1 does.
         Select Case from1
             Case "メートル"
-                k = 長く1
+                k = メートル1
             Case "ヤード"
                 k = ヤード1
             Case "尺"
@@ -108,7 +108,7 @@ Public Class Form3
 
         Select Case to2
             Case "メートル"
-                j = 長く1
+                j = メートル1
             Case "ヤード"
                 j = ヤード1
             Case "尺"
