@@ -22,8 +22,8 @@ Public Class Form3
     ''' </summary>
     Dim k As Single
     Dim j As Single
-    Dim to2 As Object
-    Dim from1 As Object
+    Dim from2 As Object
+    Dim to1 As Object
 
 
     Private Sub 電卓の表示ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 電卓の表示ToolStripMenuItem.Click
@@ -70,12 +70,12 @@ Public Class Form3
         j = Double.Parse(j)
 
 
-        from1 = L1.Text
-        to2 = L2.Text
+        to1 = L1.Text
+        from2 = L2.Text
 
 
         ' Text typed into the box that matches no case leaves T2 as it was, as a non-numeric T1 does.
-        Select Case from1
+        Select Case to1
             Case "メートル"
                 k = メートル1
             Case "ヤード"
@@ -106,7 +106,7 @@ Public Class Form3
                 Exit Sub
         End Select
 
-        Select Case to2
+        Select Case from2
             Case "メートル"
                 j = メートル1
             Case "ヤード"
@@ -146,8 +146,8 @@ Public Class Form3
         ' They keep their last factors.
         k = ""
         j = ""
-        from1 = ""
-        to2 = ""
+        to1 = ""
+        from2 = ""
 
     End Sub
 
@@ -162,8 +162,8 @@ Public Class Form3
         T2.Text = ""
         k = ""
         j = ""
-        from1 = ""
-        to2 = ""
+        to1 = ""
+        from2 = ""
         L1.Text = "メートル"
         L2.Text = "メートル"
         T1.Focus()
