@@ -152,7 +152,6 @@ Public Class F1
         '足し算処理(仮値保存)'
         '=================='
         i = 1
-        a = Double.Parse(a)
         ' The entry is saved as the first operand before the box is cleared; doing these two steps
         ' the other way round would store an empty string.
         a = T1.Text

@@ -66,8 +66,6 @@ Public Class Form3
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         On Error Resume Next
-        k = Double.Parse(k)
-        j = Double.Parse(j)
 
 
         to1 = L1.Text
