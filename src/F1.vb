@@ -42,13 +42,13 @@ Public Class F1
         End
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub F1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         On Error Resume Next
         ' KeyPreview lets the form see key events before the focused control gets them.
         Me.KeyPreview = True
     End Sub
 
-    Private Sub Form1_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyUp
+    Private Sub F1_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyUp
         On Error Resume Next
         If e.KeyCode = Keys.Enter Then
             Me.ProcessTabKey(Not e.Shift)
@@ -80,11 +80,11 @@ Public Class F1
 
     End Sub
 
-    Private Sub MenuStrip1_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles M1.ItemClicked
+    Private Sub M1_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles M1.ItemClicked
 
     End Sub
 
-    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B1.Click
+    Private Sub B1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B1.Click
         ' With On Error Resume Next a failing parse or conversion only skips that one statement,
         ' so the reset of a and i below still runs.
         On Error Resume Next
@@ -215,7 +215,7 @@ Public Class F1
         T1.Focus()
     End Sub
 
-    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B2.Click
+    Private Sub B2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B2.Click
         On Error Resume Next
         'テキストボックス内を空にする'
         T1.Text = ""
@@ -302,13 +302,13 @@ Public Class F1
 
     End Sub
 
-    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B3.Click
+    Private Sub B3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B3.Click
         On Error Resume Next
         'テキストボックスの内容を複製する'
         m = T1.Text
     End Sub
 
-    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B4.Click
+    Private Sub B4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B4.Click
         On Error Resume Next
         'テキストボックスにmを貼付け'
         T1.Text = m
