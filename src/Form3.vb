@@ -29,10 +29,10 @@ Public Class Form3
     Private Sub 電卓の表示ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 電卓の表示ToolStripMenuItem.Click
 
         On Error Resume Next
-        Dim f3 = New F1
-        f3.ShowDialog(Me)
+        Dim frm = New F1
+        frm.ShowDialog(Me)
         ' ShowDialog does not dispose the form when it closes, so it is disposed here.
-        f3.Dispose()
+        frm.Dispose()
 
     End Sub
     Private Sub すべて閉じるToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles すべて閉じるToolStripMenuItem.Click
@@ -50,10 +50,10 @@ Public Class Form3
         T1.Text = 1
         ' KeyPreview lets the form see Enter before the focused control does.
         Me.KeyPreview = True
-        AddHandler Me.KeyUp, AddressOf Me.Form1_KeyUp
+        AddHandler Me.KeyUp, AddressOf Me.Form3_KeyUp
 
     End Sub
-    Private Sub Form1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub Form3_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         'エンターキーが押されたか調べる
         If e.KeyCode = Keys.Enter Then
             'エンターキーが押されたときは、タブキーを押されたことにする
